@@ -1,0 +1,5 @@
+Module Program
+    Sub Main()
+        Application.Run(New FormWaitBox())
+    End Sub
+End Module
