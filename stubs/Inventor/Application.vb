@@ -2,14 +2,8 @@
 ' CreateObject("Inventor.Application") makes it, and it only says when it is made visible.
 Namespace Inventor
     Public Class Application
-        Private mVisible As Boolean
-
-        Public Property Visible As Boolean
-            Get
-                Return mVisible
-            End Get
+        Public WriteOnly Property Visible As Boolean
             Set(ByVal value As Boolean)
-                mVisible = value
                 Console.WriteLine("Inventor.Application.Visible = " & value)
             End Set
         End Property
