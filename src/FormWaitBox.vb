@@ -14,7 +14,7 @@ Friend Class FormWaitBox
         Dim Err As Boolean = False
 
         Try
-            Dim P As Process = Process.Start("Inventor.exe")
+            Process.Start("Inventor.exe")
             Err = False
         Catch ex As Exception
             Err = True
