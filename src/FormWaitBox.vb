@@ -11,16 +11,16 @@ Friend Class FormWaitBox
         Application.DoEvents()
 
         Dim oAppl As Inventor.Application = Nothing
-        Dim Err As Boolean = False
+        Dim startFailed As Boolean = False
 
         Try
             Process.Start("Inventor.exe")
-            Err = False
+            startFailed = False
         Catch ex As Exception
-            Err = True
+            startFailed = True
         End Try
 
-        If Err Then
+        If startFailed Then
 
             Dim ProgFiles As String
             ProgFiles = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
@@ -37,9 +37,9 @@ Friend Class FormWaitBox
                     End If
                 End If
                 P.Start()
-                Err = False
+                startFailed = False
             Catch ex As Exception
-                Err = True
+                startFailed = True
                 MsgBox("Could not start Inventor.", MsgBoxStyle.OkOnly, "MDTools")
             End Try
 
@@ -48,7 +48,7 @@ Friend Class FormWaitBox
 
         ' Automation is tried only when both process starts failed; GetObject attaches to a
         ' running instance, and CreateObject starts a new one.
-        If Err Then
+        If startFailed Then
             Try
                 oAppl = GetObject(, "Inventor.Application")
 
