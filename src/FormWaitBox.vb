@@ -33,8 +33,6 @@ Friend Class FormWaitBox
                 ' does not exist.
                 If Not IO.Directory.Exists(P.StartInfo.WorkingDirectory) Then
                     P.StartInfo.WorkingDirectory = ProgFiles & "\Autodesk\Inventor 2015\Bin\"
-                    If Not IO.Directory.Exists(P.StartInfo.WorkingDirectory) Then
-                    End If
                 End If
                 P.Start()
                 startFailed = False
